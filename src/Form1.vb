@@ -37,6 +37,7 @@ Public Class Form1
     Private Sub TreeView1_AfterSelect(sender As Object, e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         Dim Temp As String() = New String(20) {}
         Dim HelpCount As Integer
+        If TreeView1.SelectedNode.Text = strKoumoku Then Exit Sub '履歴の前後にジャンプしたときの選択は記録しない
         If HelpViewMode = True Then     '履歴の前後にジャンプしたあとならば
             ' Entries newer than the current position are dropped. With Location 2 and CountMax 5,
             ' slots 2 to 5 move to 0 to 3 and CountMax becomes 3.

@@ -9,6 +9,12 @@ Public Class Form1Tests
         Tree(form).SelectedNode = Tree(form).Nodes(0).Nodes(Array.IndexOf(Topics, topic))
     End Sub
 
+    ' ツールバーのボタンを押し、ツリーで選択されている項目を返す
+    Private Shared Function Press(form As Form1, button As String) As String
+        CType(form.Controls("ToolStrip1"), ToolStrip).Items(button).PerformClick()
+        Return Tree(form).SelectedNode.Text
+    End Function
+
     <Fact>
     Public Sub LoadTitlesTheWindowAndFillsTheTree()
         Using form As New Form1()
@@ -37,6 +43,39 @@ Public Class Form1Tests
             Dim root As TreeNode = Tree(form).Nodes(0)
             Tree(form).SelectedNode = root
             Assert.Same(root, Tree(form).SelectedNode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BackAndForwardStepThroughTheTopicsSeenAndAClickDropsTheNewerOnes()
+        Using form As New Form1()
+            form.Show()
+            For Each topic In Topics
+                SelectTopic(form, topic)
+            Next
+            Assert.Equal("使い方", Press(form, "ToolStripButton1"))
+            Assert.Equal("はじめに", Press(form, "ToolStripButton1"))
+            Assert.Equal("使い方", Press(form, "ToolStripButton2"))
+            SelectTopic(form, "バージョン情報")
+            Assert.Equal("使い方", Press(form, "ToolStripButton1"))
+            Assert.Equal("バージョン情報", Press(form, "ToolStripButton2"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BackStopsAtTheOldestTopicAFullHistoryKeeps()
+        Using form As New Form1()
+            form.Show()
+            For i = 0 To 11 ' HISTRY_MAX (10) + 2 回選択する
+                SelectTopic(form, Topics(i Mod 3))
+            Next
+            For i = 1 To 9
+                Press(form, "ToolStripButton1")
+            Next
+            ' 最新 (i = 11) から HISTRY_MAX 前の i = 1 まで戻れ、それより前には戻らないので、次へで i = 2 に進む
+            Assert.Equal(Topics(1), Press(form, "ToolStripButton1"))
+            Press(form, "ToolStripButton1")
+            Assert.Equal(Topics(2), Press(form, "ToolStripButton2"))
         End Using
     End Sub
 End Class
