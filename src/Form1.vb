@@ -112,7 +112,7 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        If HelpHistryLocation <> HISTRY_MAX Then
+        If HelpHistryLocation < HelpHistryCountMax Then '記録された一番古い項目より前には戻らない
             HelpHistryLocation = HelpHistryLocation + 1
             strKoumoku = HelpTermHistry(HelpHistryLocation)
             help_browse(strKoumoku)

@@ -59,6 +59,13 @@ Public Class Form1Tests
             SelectTopic(form, "バージョン情報")
             Assert.Equal("使い方", Press(form, "ToolStripButton1"))
             Assert.Equal("バージョン情報", Press(form, "ToolStripButton2"))
+            ' 記録された項目より多く戻ってからツリーで選んでも、一番古い項目 (表示時に選ばれるルートの題で、選択は変わらない) より前へは戻らない
+            For i = 1 To 4
+                Press(form, "ToolStripButton1")
+            Next
+            SelectTopic(form, "使い方")
+            Press(form, "ToolStripButton1")
+            Assert.Equal("使い方", Press(form, "ToolStripButton1"))
         End Using
     End Sub
 
