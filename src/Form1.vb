@@ -83,27 +83,21 @@ Public Class Form1
     End Function
     Private Sub help_browse(ByVal Bterm As String)
 
-        Dim text0 As String
-        Dim text1 As String
-        Dim text2 As String
         ' Only these three exact titles load a page. Other text, such as the root title, leaves
         ' the browser unchanged.
         If Bterm = "はじめに" Then
 
-            text0 = My.Resources.gaiyou
-            WebBrowser1.DocumentText = text0
+            WebBrowser1.DocumentText = My.Resources.gaiyou
             TreeView1.SelectedNode = GetNodeFromPosition(TreeView1.Nodes, New Integer() {0, 0})
             TreeView1.Focus()
 
         ElseIf Bterm = "使い方" Then
 
-            text1 = My.Resources.howtouse
-            WebBrowser1.DocumentText = text1
+            WebBrowser1.DocumentText = My.Resources.howtouse
             TreeView1.SelectedNode = GetNodeFromPosition(TreeView1.Nodes, New Integer() {0, 1})
             TreeView1.Focus()
         ElseIf Bterm = "バージョン情報" Then
-            text2 = My.Resources.version
-            WebBrowser1.DocumentText = text2
+            WebBrowser1.DocumentText = My.Resources.version
             TreeView1.SelectedNode = GetNodeFromPosition(TreeView1.Nodes, New Integer() {0, 2})
 
             TreeView1.Focus()
