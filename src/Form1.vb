@@ -28,9 +28,9 @@ Public Class Form1
 
     Private Sub LoadTree()
         Dim parent As TreeNode = TreeView1.Nodes.Add("MOSpeechヘルプ")
-        Dim child As TreeNode = parent.Nodes.Add("はじめに")
-        child = parent.Nodes.Add("使い方")
-        child = parent.Nodes.Add("バージョン情報")
+        parent.Nodes.Add("はじめに")
+        parent.Nodes.Add("使い方")
+        parent.Nodes.Add("バージョン情報")
 
     End Sub
 
