@@ -1,5 +1,5 @@
 Public Class Form1
-    Dim strKoumoku As String '3 'チェックする用語
+    Dim strKoumoku As String 'チェックする用語
     ''' <summary>
     ''' Slot 0 is the newest topic. Only slots 0 to HISTRY_MAX are used, and Temp in AfterSelect
     ''' holds 21, so HISTRY_MAX must stay at 20 or below.
